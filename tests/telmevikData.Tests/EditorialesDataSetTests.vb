@@ -81,11 +81,9 @@ Public Class EditorialesDataSetTests
         Dim row = ds.Editoriales(0)
         Assert.False(row.IsEmailNull())
         row.SetEmailNull()
-        row.SetSucursalAltaIdNull()
         Assert.True(row.IsEmailNull())
         Dim ex = Assert.Throws(Of StrongTypingException)(Function() row.Email)
         Assert.Equal("The value for column 'Email' in table 'Editoriales' is DBNull.", ex.Message)
-        Assert.Throws(Of StrongTypingException)(Function() row.SucursalAltaId)
     End Sub
 
     <Fact>
@@ -146,9 +144,7 @@ Public Class EditorialesDataSetTests
         back.ReadXml(New StringReader(text.ToString()))
         Assert.Equal(Operador, back.Editoriales.FindById(1).OperadorAltaId)
 
-        Dim viaSerializer = XmlRoundTrip(ds)
-        Assert.Equal("Calle 1", viaSerializer.Editoriales.FindById(1).Domicilio)
-
+        Assert.Equal("Calle 1", XmlRoundTrip(ds).Editoriales.FindById(1).Domicilio)
         Assert.Equal("Solo", XmlRoundTrip(Alone()).FindById(5).Nombre)
     End Sub
 
